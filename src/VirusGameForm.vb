@@ -663,10 +663,10 @@ Public Class VirusGameForm
     End Sub
 
     ''' <summary>
-    ''' Stops once a single entry remains, so the final list entry is never shown.
+    ''' Stops once every entry has been answered and removed.
     ''' </summary>
     Private Sub GenerateQuestion()
-        If Questions.Count = 1 Then
+        If Questions.Count = 0 Then
             MessageBox.Show("You got through all the questions! sit back and wait!")
             ButtonQuestionA.Hide()
             ButtonQuestionB.Hide()
@@ -789,7 +789,7 @@ Public Class VirusGameForm
         Next
     End Sub
 
-    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.Closing
+    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         ' Only a user close asks for confirmation. No and Cancel both keep the game open.
         If e.CloseReason = CloseReason.UserClosing Then
             Dim res As DialogResult
