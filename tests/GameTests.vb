@@ -18,6 +18,7 @@ Public Class GameTests
         Answerer.Answer = DialogResult.Yes
         Dim Seen As New List(Of String)
         Dim FirstZone As GeographyData = Nothing
+        Dim Asked As QuestionsData = Nothing
         Using Player As New Timer With {.Interval = 50}
             AddHandler Player.Tick,
                 Sub()
@@ -25,10 +26,9 @@ Public Class GameTests
                     ' The figures are filled in once the first message box of Form1_Load is answered.
                     If Game IsNot Nothing AndAlso Game.LabelVirusTicksLeft.Text <> "Ticks left:" Then
                         Player.Stop()
-                        Dim Asked = Game.Questions(Virus.QuestionIndexCurrent)
-                        Seen.AddRange({Game.LabelVirusIFR.Text, Game.LabelVirusR0.Text, Game.LabelVirusRecoveryRate.Text, Game.LabelVirusLockdown.Text, Game.LabelVirusVaccineRate.Text, Game.LabelVirusTicksLeft.Text})
-                        Assert.Equal(Asked.Question, Game.RichTextBoxQuestion.Text)
-                        Assert.Equal({Asked.AnswerA, Asked.AnswerB, Asked.AnswerC, Asked.AnswerD}, {Game.ButtonQuestionA.Text, Game.ButtonQuestionB.Text, Game.ButtonQuestionC.Text, Game.ButtonQuestionD.Text})
+                        Asked = Game.Questions(Virus.QuestionIndexCurrent)
+                        Seen.AddRange({Game.LabelVirusIFR.Text, Game.LabelVirusR0.Text, Game.LabelVirusRecoveryRate.Text, Game.LabelVirusLockdown.Text, Game.LabelVirusVaccineRate.Text, Game.LabelVirusTicksLeft.Text,
+                                       Game.RichTextBoxQuestion.Text, Game.ButtonQuestionA.Text, Game.ButtonQuestionB.Text, Game.ButtonQuestionC.Text, Game.ButtonQuestionD.Text})
                         FirstZone = Game.Continents.Single(Function(Zone) Zone.CurrentInfected > 0)
                         Game.Close()
                     End If
@@ -37,7 +37,8 @@ Public Class GameTests
             GameGlobals.Main()
         End Using
 
-        Assert.Equal({"IFR: 0.01", "R0: 0.22", "RR: 0.05", "LC: 3", "VC: 1", "Ticks Left: 700"}, Seen)
+        Assert.Equal({"IFR: 0.01", "R0: 0.22", "RR: 0.05", "LC: 3", "VC: 1", "Ticks Left: 700",
+                      Asked.Question, Asked.AnswerA, Asked.AnswerB, Asked.AnswerC, Asked.AnswerD}, Seen)
         Assert.Equal({"Name your virus:", Shown + " has been discovered in " + FirstZone.Name + "!", "Are you sure you want to end the game?"}, Answerer.Messages)
     End Sub
 
