@@ -59,7 +59,7 @@ Public Class GameTests
         Game.Button1.PerformClick()
         Assert.True(Game.Timer1.Enabled)
         Assert.False(Game.Button1.Visible)
-        Assert.False(Game.ButtonBuffLockdown.Visible OrElse Game.ButtonBuffVaccine.Visible OrElse Game.ButtonBuffIFR.Visible OrElse Game.ButtonBuffR0.Visible OrElse Game.ButtonBuffPropaganda.Visible)
+        Assert.DoesNotContain(BuffButtons(Game), Function(Shown) Shown.Visible)
         AnswerButton(Game, True).PerformClick()
         Assert.Equal(1, Virus.ScoringTotalRight)
     End Sub
@@ -105,7 +105,7 @@ Public Class GameTests
         AnswerAndWait(Game, True)
         Assert.Equal(1, Virus.ScoringBuffsAvailable)
         Assert.Equal("Buffs: 1", Game.LabelBuffsNum.Text)
-        Assert.True(Game.ButtonBuffLockdown.Visible AndAlso Game.ButtonBuffVaccine.Visible AndAlso Game.ButtonBuffIFR.Visible AndAlso Game.ButtonBuffR0.Visible AndAlso Game.ButtonBuffPropaganda.Visible)
+        Assert.All(BuffButtons(Game), Sub(Shown) Assert.True(Shown.Visible))
     End Sub
 
     <Fact>
@@ -160,7 +160,7 @@ Public Class GameTests
         Assert.True(Game.ButtonBuffPropaganda.Visible)
         Game.ButtonBuffPropaganda.PerformClick()
         Assert.Equal("Buffs: 0", Game.LabelBuffsNum.Text)
-        Assert.False(Game.ButtonBuffLockdown.Visible OrElse Game.ButtonBuffVaccine.Visible OrElse Game.ButtonBuffIFR.Visible OrElse Game.ButtonBuffR0.Visible OrElse Game.ButtonBuffPropaganda.Visible)
+        Assert.DoesNotContain(BuffButtons(Game), Function(Shown) Shown.Visible)
 
         Tick(Game)
         Assert.Equal({"VC: 1.3", "IFR: 0.008", "R0: 0.1913", "LC: 3.75"}, {Game.LabelVirusVaccineRate.Text, Game.LabelVirusIFR.Text, Game.LabelVirusR0.Text, Game.LabelVirusLockdown.Text})

@@ -46,11 +46,11 @@ End Class
 ''' Timer1_Tick for each tick of the epidemic.
 ''' </summary>
 Public Module Play
-    Public Function NewGame(Optional Seed As Integer = 1) As VirusGameForm
+    Public Function NewGame() As VirusGameForm
         Virus = New VirusData
         VirusName = "Blight"
         Rnd(-1)
-        Randomize(Seed)
+        Randomize(1)
         Dim Game As New VirusGameForm
         Game.Show()
         Return Game
@@ -84,6 +84,10 @@ Public Module Play
         AnswerButton(Game, Right).PerformClick()
         Tick(Game, 2)
     End Sub
+
+    Public Function BuffButtons(Game As VirusGameForm) As Button()
+        Return {Game.ButtonBuffLockdown, Game.ButtonBuffVaccine, Game.ButtonBuffIFR, Game.ButtonBuffR0, Game.ButtonBuffPropaganda}
+    End Function
 
     Public Function ZoneButton(Game As VirusGameForm, Zone As GeographyData) As Button
         Return CType(Game.Controls.Find("Button" + Zone.Name.Replace(" ", ""), True)(0), Button)
