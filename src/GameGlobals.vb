@@ -8,6 +8,7 @@ Module GameGlobals
     Sub Main()
         VirusName = InputBox("Name your virus:", "New Virus")
         If VirusName = "" Then VirusName = Nothing
+        Randomize()
         Application.Run(New VirusGameForm)
     End Sub
 End Module
