@@ -189,6 +189,7 @@ Public Class VirusGameForm
         If Virus.TicksRemaining < 1 Then
             Timer1.Stop()
             Endgame()
+            Exit Sub
         End If
 
         Virus.TicksRemaining -= 1
@@ -282,10 +283,12 @@ Public Class VirusGameForm
                                 ' An imported zone starts at 1 case and enters the +2 ramp on the
                                 ' next tick.
                                 Continents(ImportationCounter).CurrentInfected = 1 'Move the infections
-                                ' MessageBox.Show runs its own message loop, so Timer1 keeps
-                                ' raising Tick while this box is open and more ticks can run
-                                ' inside this one before it returns.
+                                ' MessageBox.Show runs its own message loop, so Timer1 is
+                                ' stopped while this box is open; otherwise more ticks would
+                                ' run inside this one before it returns.
+                                Timer1.Stop()
                                 MessageBox.Show(Virus.Name + " has spread to " + Continents(ImportationCounter).Name + "!")
+                                Timer1.Start()
                                 Exit For
                             End If
                         Next

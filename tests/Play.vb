@@ -57,7 +57,8 @@ Public Module Play
     End Function
 
     ''' <summary>
-    ''' Clicks Start The Game!, then stops the real timer so that the test runs each tick itself.
+    ''' Clicks Start The Game!, then stops the real timer so that the test runs each tick itself;
+    ''' Tick stops it again after a spread message has restarted it.
     ''' </summary>
     Public Sub StartGame(Game As VirusGameForm)
         Game.Button1.PerformClick()
@@ -68,6 +69,7 @@ Public Module Play
         Dim TickHandler = GetType(VirusGameForm).GetMethod("Timer1_Tick", BindingFlags.NonPublic Or BindingFlags.Instance)
         For Counter = 1 To Count
             TickHandler.Invoke(Game, {Game.Timer1, EventArgs.Empty})
+            Game.Timer1.Stop()
         Next
     End Sub
 
