@@ -361,39 +361,39 @@ Public Class VirusGameForm
             For ContinentsCounter = 0 To Continents.Length - 1
                 ' The 0.2 power brightens small shares. 1% infected gives 0.398, red 80 and green
                 ' 96; 0.1% gives 0.251.
-                Dim Propaganda As Double = Math.Min((Continents(ContinentsCounter).CurrentInfected / Continents(ContinentsCounter).CurrentPopulation) ^ 0.2, 1)
+                Dim Proportion As Double = Math.Min((Continents(ContinentsCounter).CurrentInfected / Continents(ContinentsCounter).CurrentPopulation) ^ 0.2, 1)
                 Dim Ctl = Controls.Find("Button" + Continents(ContinentsCounter).Name.Replace(" ", ""), True)(0)
-                ' Propaganda is at most 1, so red stays at or below 200 and green at or below 160,
+                ' Proportion is at most 1, so red stays at or below 200 and green at or below 160,
                 ' within FromArgb's 0 to 255 limit.
-                Ctl.BackColor = Color.FromArgb(Propaganda * 200, (1 - Propaganda) * 160, 0)
+                Ctl.BackColor = Color.FromArgb(Proportion * 200, (1 - Proportion) * 160, 0)
 
             Next
         ElseIf Virus.Displaytype = "CasesAny" Then
             For ContinentsCounter = 0 To Continents.Length - 1
-                Dim Propaganda As Double = 0
+                Dim Proportion As Double = 0
                 If Continents(ContinentsCounter).CurrentInfected = 0 Then
-                    Propaganda = 0
+                    Proportion = 0
                 Else
-                    Propaganda = 1
+                    Proportion = 1
                 End If
                 Dim Ctl = Controls.Find("Button" + Continents(ContinentsCounter).Name.Replace(" ", ""), True)(0)
-                Ctl.BackColor = Color.FromArgb(Propaganda * 200, (1 - Propaganda) * 160, 0)
+                Ctl.BackColor = Color.FromArgb(Proportion * 200, (1 - Proportion) * 160, 0)
 
             Next
         ElseIf Virus.Displaytype = "DeathsProportional" Then
             For ContinentsCounter = 0 To Continents.Length - 1
                 ' Uses StartingPopulation because CurrentPopulation shrinks as people die.
-                Dim Propaganda As Double = Math.Min((Continents(ContinentsCounter).CurrentDead / Continents(ContinentsCounter).StartingPopulation) ^ 0.2, 1)
+                Dim Proportion As Double = Math.Min((Continents(ContinentsCounter).CurrentDead / Continents(ContinentsCounter).StartingPopulation) ^ 0.2, 1)
                 Dim Ctl = Controls.Find("Button" + Continents(ContinentsCounter).Name.Replace(" ", ""), True)(0)
-                Ctl.BackColor = Color.FromArgb(Propaganda * 200, (1 - Propaganda) * 160, 0)
+                Ctl.BackColor = Color.FromArgb(Proportion * 200, (1 - Proportion) * 160, 0)
 
             Next
         ElseIf Virus.Displaytype = "VaccinesProportional" Then
             For ContinentsCounter = 0 To Continents.Length - 1
-                Dim Propaganda As Double = Math.Min((Continents(ContinentsCounter).CurrentVaccinated / Continents(ContinentsCounter).CurrentPopulation) ^ 0.2, 1)
+                Dim Proportion As Double = Math.Min((Continents(ContinentsCounter).CurrentVaccinated / Continents(ContinentsCounter).CurrentPopulation) ^ 0.2, 1)
                 Dim Ctl = Controls.Find("Button" + Continents(ContinentsCounter).Name.Replace(" ", ""), True)(0)
                 ' Vaccination uses a blue scale instead of red and green.
-                Ctl.BackColor = Color.FromArgb((1 - Propaganda) * 160, 0, Propaganda * 200)
+                Ctl.BackColor = Color.FromArgb((1 - Proportion) * 160, 0, Proportion * 200)
 
             Next
 
