@@ -750,11 +750,7 @@ Public Class VirusGameForm
         ImplimentBuff(3)
     End Sub
 
-    ''' <summary>
-    ''' Despite the handler's name, it handles ButtonBuffR0 and applies buff 4, which divides
-    ''' BasicR0.
-    ''' </summary>
-    Private Sub ButtonBuffRecovery_Click(sender As Object, e As EventArgs) Handles ButtonBuffR0.Click
+    Private Sub ButtonBuffR0_Click(sender As Object, e As EventArgs) Handles ButtonBuffR0.Click
         ImplimentBuff(4)
     End Sub
 
