@@ -420,9 +420,8 @@ Public Class VirusGameForm
 
     End Sub
     Private Sub InitialiseData()
-        ' The bound must match the size of Continents. Adding a zone also needs a map button and a
-        ' new slot in the cumulative probability table.
-        For datacounter = 0 To 11
+        ' Adding a zone needs a map button and a new slot in the cumulative probability table.
+        For datacounter = 0 To Continents.Length - 1
             Continents(datacounter) = New GeographyData
         Next
         'Europe
